@@ -32,9 +32,9 @@ Public Class Form1Tests
 									 End Sub)
 			CType(form.Controls("cmd_input"), Button).PerformClick()
 			answering.Wait()
-			Assert.Equal(String.Join(vbCrLf, {"Smith", "101", "75", "", "", "102", "80.5", "", "Jones", "103", "90", "", ""}),
-						 form.Controls("TextBox1").Text)
-			Assert.Equal({"Smith", "101", "75", "", "", "102", "80.5", "", "Jones", "103", "90", ""}, File.ReadAllLines("C:\temp\temp.txt"))
+			Dim lines = {"Smith", "101", "75", "", "", "102", "80.5", "", "Jones", "103", "90", ""}
+			Assert.Equal(String.Join(vbCrLf, lines) & vbCrLf, form.Controls("TextBox1").Text)
+			Assert.Equal(lines, File.ReadAllLines("C:\temp\temp.txt"))
 		End Using
 		Application.DoEvents() ' lets Mono take the closed form's windows off the display
 	End Sub
