@@ -30,6 +30,7 @@ Public Class Form1
 		' CreateText overwrites any existing file; the C:\temp folder must already exist.
 		objStreamWriter = File.CreateText("C:\temp\temp.txt")
 
+		Try
 		For count = 1 To 3
 			'Get the data from the user
 			lastname = InputBox("Enter the last name")
@@ -41,7 +42,7 @@ Public Class Form1
 			objStreamWriter.WriteLine(regnumber)
 
 			' Option Strict Off converts the reply to Single implicitly; an empty or non-numeric
-			' reply throws.
+			' reply throws, which shows the message and ends the input.
 			grade = InputBox("Enter the grade")
 			TextBox1.AppendText(grade & vbCrLf)
 
@@ -52,9 +53,12 @@ Public Class Form1
 			' Each record takes four file lines: name, number, grade, blank.
 			objStreamWriter.WriteLine()
 		Next
-
+		Catch ex As InvalidCastException
+			MsgBox(ex.Message)
+		Finally
 		'close the file
 		objStreamWriter.Close()
+		End Try
 
 	End Sub
 End Class
